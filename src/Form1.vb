@@ -160,23 +160,20 @@ Public Class Form1
         If L = "Ballast Load" Then loadType = 0
         If L = "Fully Load" Then loadType = 1
         If L = "Eccentric Load" Then loadType = 2
-        ' These controls are made visible again only by Button2_Click_1, so a later run with water
-        ' still leaves them hidden.
-        If Deep2 = 0 Then
-            Draft2.Visible = False
-            PeriodRoll2.Visible = False
-            Metacenter2.Visible = False
-            Restore2.Visible = False
-            Gravity2.Visible = False
-            Stable2.Visible = False
-            Label28.Visible = False
-            Label34.Visible = False
-            Label13.Visible = False
-            Label32.Visible = False
-            Label14.Visible = False
-            Label8.Visible = False
-            Label9.Visible = False
-        End If
+        ' The water-case column is shown only when H1 is not 0.
+        Draft2.Visible = Deep2 <> 0
+        PeriodRoll2.Visible = Deep2 <> 0
+        Metacenter2.Visible = Deep2 <> 0
+        Restore2.Visible = Deep2 <> 0
+        Gravity2.Visible = Deep2 <> 0
+        Stable2.Visible = Deep2 <> 0
+        Label28.Visible = Deep2 <> 0
+        Label34.Visible = Deep2 <> 0
+        Label13.Visible = Deep2 <> 0
+        Label32.Visible = Deep2 <> 0
+        Label14.Visible = Deep2 <> 0
+        Label8.Visible = Deep2 <> 0
+        Label9.Visible = Deep2 <> 0
         ' dx0 and dy0 are the clear sizes of one cell. For example, B=6, ts=0.15, N=1, ti=0.15
         ' gives (6-0.3-0.15)/2 = 2.775 m.
         Dim dx0 As Double = (footW - 2 * ts - Num_N * ti) / (Num_N + 1)
