@@ -161,19 +161,9 @@ Public Class Form1
         If L = "Fully Load" Then loadType = 1
         If L = "Eccentric Load" Then loadType = 2
         ' The water-case column is shown only when H1 is not 0.
-        Draft2.Visible = Deep2 <> 0
-        PeriodRoll2.Visible = Deep2 <> 0
-        Metacenter2.Visible = Deep2 <> 0
-        Restore2.Visible = Deep2 <> 0
-        Gravity2.Visible = Deep2 <> 0
-        Stable2.Visible = Deep2 <> 0
-        Label28.Visible = Deep2 <> 0
-        Label34.Visible = Deep2 <> 0
-        Label13.Visible = Deep2 <> 0
-        Label32.Visible = Deep2 <> 0
-        Label14.Visible = Deep2 <> 0
-        Label8.Visible = Deep2 <> 0
-        Label9.Visible = Deep2 <> 0
+        For Each c As Control In {Draft2, PeriodRoll2, Metacenter2, Restore2, Gravity2, Stable2, Label28, Label34, Label13, Label32, Label14, Label8, Label9}
+            c.Visible = Deep2 <> 0
+        Next
         ' dx0 and dy0 are the clear sizes of one cell. For example, B=6, ts=0.15, N=1, ti=0.15
         ' gives (6-0.3-0.15)/2 = 2.775 m.
         Dim dx0 As Double = (footW - 2 * ts - Num_N * ti) / (Num_N + 1)
