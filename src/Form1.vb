@@ -138,25 +138,30 @@ Public Class Form1
         If L = "Ballast Load" Then Label17.Visible = True
         If L = "Fully Load" Then Label11.Visible = True
         If L = "Eccentric Load" Then Label12.Visible = True
-        ' Double.Parse uses the current culture and throws on a blank or non-numeric box. Every
-        ' input, including the hidden WeightW, must hold a number before calculating.
-        footH = Double.Parse(HeightH.Text)
-        footW = Double.Parse(widthB.Text)
-        footL = Double.Parse(LenghtL.Text)
-        grc = Double.Parse(gamaRC.Text)
-        gq = Double.Parse(gamaW.Text)
-        Num_M = Double.Parse(NumM.Text)
-        Num_N = Double.Parse(NumN.Text)
-        ' t0 is the corner fillet size taken from Coner, and ts is the outer wall thickness taken
-        ' from DepthOutW. The variable letters differ from the on-screen labels.
-        t0 = Double.Parse(Coner.Text)
-        ti = Double.Parse(DepthWall.Text)
-        ts = Double.Parse(DepthOutW.Text)
-        tb = Double.Parse(DepthSlab.Text)
-        tp = Double.Parse(DepthTop.Text)
-        teta = Double.Parse(Angle.Text)
-        Deep2 = Double.Parse(HeightH1.Text)
-        weight = Double.Parse(WeightW.Text)
+        ' Double.Parse uses the current culture. A blank or non-numeric box, including the hidden
+        ' WeightW, shows a message and nothing is calculated.
+        Try
+            footH = Double.Parse(HeightH.Text)
+            footW = Double.Parse(widthB.Text)
+            footL = Double.Parse(LenghtL.Text)
+            grc = Double.Parse(gamaRC.Text)
+            gq = Double.Parse(gamaW.Text)
+            Num_M = Double.Parse(NumM.Text)
+            Num_N = Double.Parse(NumN.Text)
+            ' t0 is the corner fillet size taken from Coner, and ts is the outer wall thickness taken
+            ' from DepthOutW. The variable letters differ from the on-screen labels.
+            t0 = Double.Parse(Coner.Text)
+            ti = Double.Parse(DepthWall.Text)
+            ts = Double.Parse(DepthOutW.Text)
+            tb = Double.Parse(DepthSlab.Text)
+            tp = Double.Parse(DepthTop.Text)
+            teta = Double.Parse(Angle.Text)
+            Deep2 = Double.Parse(HeightH1.Text)
+            weight = Double.Parse(WeightW.Text)
+        Catch ex As FormatException
+            MessageBox.Show("請在每個輸入欄填入數值")
+            Exit Sub
+        End Try
         If L = "Ballast Load" Then loadType = 0
         If L = "Fully Load" Then loadType = 1
         If L = "Eccentric Load" Then loadType = 2

@@ -26,6 +26,11 @@ Public Class Form1Tests
 
     ' Selects an item of the list and returns how many message boxes it showed, closing each one.
     Private Shared Function SelectItem(f As Form1, item As Integer) As Integer
+        Return MessagesShown(f, Sub() CType(f.Controls("CheckedListBox1"), CheckedListBox).SelectedIndex = item)
+    End Function
+
+    ' Runs the action and returns how many message boxes it showed, closing each one.
+    Private Shared Function MessagesShown(f As Form1, action As Action) As Integer
         Dim shown = 0
         Dim closer As New Timer With {.Interval = 200}
         AddHandler closer.Tick, Sub()
@@ -34,7 +39,7 @@ Public Class Form1Tests
                                     Next
                                 End Sub
         closer.Start()
-        CType(f.Controls("CheckedListBox1"), CheckedListBox).SelectedIndex = item
+        action()
         closer.Dispose()
         Return shown
     End Function
@@ -104,10 +109,12 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub BlankBoxThrowsFormatException()
+    Public Sub CalculateAfterResetAsksForNumbers()
         Using f = Open()
-            f.Controls("HeightH").Text = ""
-            Assert.Throws(Of FormatException)(Sub() Calculate(f, 0, "0"))
+            Calculate(f, 0, "0")
+            CType(f.Controls("Button2"), Button).PerformClick()
+            Assert.Equal(1, MessagesShown(f, Sub() CType(f.Controls("Button4"), Button).PerformClick()))
+            Assert.Equal("", f.Controls("Draft1").Text)
         End Using
     End Sub
 
