@@ -196,7 +196,7 @@ Public Class Form1
         Dim Height3 As Double = tb + HeightB / 2
         Dim Height4 As Double = tb + HeightB / 2
         Dim Height5 As Double = tb / 2
-        Dim Height6 As Double = tb + t0 * t0 * 2 / 3
+        Dim Height6 As Double = tb + t0 / 3
         Dim Height7 As Double = tb + HeightB / 2
         Dim Height8 As Double = footH - tp / 2
         Dim area_H1 As Double = Area1 * Height1
@@ -384,9 +384,10 @@ Public Class Form1
             Jx = 12 * Py * force * footW / 4
             Dim Ja As Double = (grc * Area + force) * (footW * footW - 12 * Py * (Gravity - Py / 2)) - 12 * Py * force * (footH - Gravity)
 
+            ' ha becomes the tangent of the heel angle, the positive root of Jx*t^2 + Ja*t - Jx = 0.
             Dim ha As Double = Math.Sqrt(Ja * Ja - 4 * Jx * (-Jx))
-            Dim HAA As Double = ha / pi
-            ha = pi - (ha - pi * HAA)
+            Dim HAA As Double = 2 * Jx
+            ha = (ha - Ja) / HAA
 
             Dim Bsita As Double = Math.Atan(ha)
             Jx = footW * footW / 12 / Py * ha
@@ -424,8 +425,8 @@ Public Class Form1
                 Jx = 12 * Py * force * footW / 4
                 Ja = (WeightIn + force) * (footW * footW - 12 * Py * (Gravity - Py / 2)) - 12 * Py * force * (footH - Gravity)
                 ha = Math.Sqrt(Ja * Ja - 4 * Jx * (-Jx))
-                HAA = ha / pi
-                ha = pi - (ha - pi * HAA)
+                HAA = 2 * Jx
+                ha = (ha - Ja) / HAA
                 Bsita = Math.Atan(ha)
 
                 Jx = footW * footW / 12 / Py * ha

@@ -72,11 +72,11 @@ Public Class Form1Tests
     Public Sub BallastLoadDryThenWithWater()
         Using f = Open()
             Dim dry = Calculate(f, 0, "0")
-            Assert.Equal({"1.51", "3.09", "1.27", "100.93", "1.48", "安  定"}, dry(0))
+            Assert.Equal({"1.51", "3.09", "1.27", "100.88", "1.48", "安  定"}, dry(0))
             Assert.False(f.Controls("Draft2").Visible)
             Assert.False(f.Controls("Label28").Visible)
             Dim wet = Calculate(f, 0, "1")
-            Assert.Equal({"2.39", "3.41", "1.04", "131.59", "1.17", "安  定"}, wet(1))
+            Assert.Equal({"2.39", "3.41", "1.04", "131.54", "1.17", "安  定"}, wet(1))
             Assert.True(f.Controls("Draft2").Visible)
             Assert.True(f.Controls("Label28").Visible)
         End Using
@@ -86,7 +86,7 @@ Public Class Form1Tests
     Public Sub BallastLoadAboveFiveDegreesUsesTheWedge()
         Using f = Open()
             f.Controls("Angle").Text = "10"
-            Assert.Equal("205.96", Calculate(f, 0, "0")(0)(3))
+            Assert.Equal("205.86", Calculate(f, 0, "0")(0)(3))
         End Using
     End Sub
 
@@ -122,8 +122,8 @@ Public Class Form1Tests
     Public Sub FullLoadDryAndWithWater()
         Using f = Open()
             Dim result = Calculate(f, 1, "1", "5")
-            Assert.Equal({"2.00", "4.32", "0.65", "68.37", "1.85", "安  定"}, result(0))
-            Assert.Equal({"2.89", "3.88", "0.80", "122.13", "1.48", "安  定"}, result(1))
+            Assert.Equal({"2.00", "4.33", "0.65", "68.32", "1.85", "安  定"}, result(0))
+            Assert.Equal({"2.89", "3.88", "0.80", "122.08", "1.49", "安  定"}, result(1))
         End Using
     End Sub
 
@@ -131,8 +131,8 @@ Public Class Form1Tests
     Public Sub EccentricLoadDryAndWithWater()
         Using f = Open()
             Dim result = Calculate(f, 2, "1", "5")
-            Assert.Equal({"1.75", "1.13", "9.55", "884.87", "1.48", "安  定"}, result(0))
-            Assert.Equal({"2.64", "1.32", "6.90", "961.01", "1.17", "安  定"}, result(1))
+            Assert.Equal({"1.75", "3.24", "1.15", "106.89", "1.48", "安  定"}, result(0))
+            Assert.Equal({"2.64", "3.06", "1.29", "180.27", "1.17", "安  定"}, result(1))
         End Using
     End Sub
 
