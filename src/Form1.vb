@@ -15,8 +15,8 @@ Public Class Form1
         Dim i As Integer
         Dim L As String = ""
         For i = 0 To CheckedListBox1.CheckedItems.Count - 1
-            ss = ss + "選定:" + CStr(CheckedListBox1.CheckedItems.Item(i).ToString()) + Chr(13) + Chr(10)
-            L = CStr(CheckedListBox1.CheckedItems.Item(i).ToString)
+            ss = ss + "選定:" + CheckedListBox1.CheckedItems.Item(i).ToString() + vbCrLf
+            L = CheckedListBox1.CheckedItems.Item(i).ToString
         Next
 
         If L = "Ballast Load" Then
@@ -122,7 +122,7 @@ Public Class Form1
         Label9.Visible = True
     End Sub
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        Dim pi As Double = 3.141592653589793
+        Dim pi As Double = Math.PI
         Dim footH As Double, footW As Double, footL As Double, grc As Double, Py As Double, Num_M As Double, Num_N As Double
         Dim tb As Double, gq As Double, t0 As Double, ti As Double, ts As Double, tp As Double, teta As Double, Deep2 As Double, weight As Double
         ' gamaR is the unit weight of the water the pontoon floats in (kN/m^3). It is fixed here;
@@ -132,8 +132,8 @@ Public Class Form1
         ' Only the last checked item, in list order, sets L. With nothing checked, L stays empty
         ' and loadType stays 0, so the ballast branch runs.
         For i = 0 To CheckedListBox1.CheckedItems.Count - 1
-            ss = ss + "選定:" + CStr(CheckedListBox1.CheckedItems.Item(i).ToString()) + Chr(13) + Chr(10)
-            L = CStr(CheckedListBox1.CheckedItems.Item(i).ToString)
+            ss = ss + "選定:" + CheckedListBox1.CheckedItems.Item(i).ToString() + vbCrLf
+            L = CheckedListBox1.CheckedItems.Item(i).ToString
         Next
         If L = "Ballast Load" Then Label17.Visible = True
         If L = "Fully Load" Then Label11.Visible = True
