@@ -128,11 +128,10 @@ Public Class Form1
         ' gamaR is the unit weight of the water the pontoon floats in (kN/m^3). It is fixed here;
         ' the gamaW box feeds gq, the liquid filled inside.
         Dim gamaR As Double = 10.1, i As Integer, loadType As Integer
-        Dim ss As String = "", L As String = ""
+        Dim L As String = ""
         ' Only the last checked item, in list order, sets L. With nothing checked, L stays empty
         ' and loadType stays 0, so the ballast branch runs.
         For i = 0 To CheckedListBox1.CheckedItems.Count - 1
-            ss = ss + "選定:" + CheckedListBox1.CheckedItems.Item(i).ToString() + vbCrLf
             L = CheckedListBox1.CheckedItems.Item(i).ToString
         Next
         If L = "Ballast Load" Then Label17.Visible = True
@@ -386,8 +385,7 @@ Public Class Form1
 
             ' ha becomes the tangent of the heel angle, the positive root of Jx*t^2 + Ja*t - Jx = 0.
             Dim ha As Double = Math.Sqrt(Ja * Ja - 4 * Jx * (-Jx))
-            Dim HAA As Double = 2 * Jx
-            ha = (ha - Ja) / HAA
+            ha = (ha - Ja) / (2 * Jx)
 
             Dim Bsita As Double = Math.Atan(ha)
             Jx = footW * footW / 12 / Py * ha
@@ -425,8 +423,7 @@ Public Class Form1
                 Jx = 12 * Py * force * footW / 4
                 Ja = (WeightIn + force) * (footW * footW - 12 * Py * (Gravity - Py / 2)) - 12 * Py * force * (footH - Gravity)
                 ha = Math.Sqrt(Ja * Ja - 4 * Jx * (-Jx))
-                HAA = 2 * Jx
-                ha = (ha - Ja) / HAA
+                ha = (ha - Ja) / (2 * Jx)
                 Bsita = Math.Atan(ha)
 
                 Jx = footW * footW / 12 / Py * ha
