@@ -250,16 +250,15 @@ Public Class Form1
             If GM = 0 Then Stable1.Text = "中  立"
             If GM < 0 Then Stable1.Text = "不安定"
 
-            ' The water fills every cell to Deep2, and its centroid is at tb + Deep2/2. Height8a
-            ' is the water weight in kN, not a height.
+            ' The water fills every cell to Deep2, and its centroid is at tb + Deep2/2.
             If Deep2 <> 0 Then
                 Dim Area8a As Double = Deep2 * dx0 * dy0 * (Num_M + 1) * (Num_N + 1)
                 Py = (grc * Area + gq * Area8a) / (gamaR * footW * footL)
                 DepthWater = Py / 2
                 Area1 = Py * footW * footL
                 Dim area_H = area_H1 + area_H2 + area_H3 + area_H4 + area_H5 + area_H6 + area_H7 + area_H8
-                Dim Height8a As Double = gq * dx0 * dy0 * Deep2 * (Num_M + 1) * (Num_N + 1)
-                Gravity = (area_H * grc + Height8a * (Deep2 / 2 + tb)) / (grc * Area + Height8a)
+                Dim WaterWeight As Double = gq * dx0 * dy0 * Deep2 * (Num_M + 1) * (Num_N + 1)
+                Gravity = (area_H * grc + WaterWeight * (Deep2 / 2 + tb)) / (grc * Area + WaterWeight)
 
                 momentInert = footW * footW * footW * footL / 12
                 Dim momentInert1 As Double = dx0 * dx0 * dx0 * dy0 / 12
@@ -335,9 +334,9 @@ Public Class Form1
                 DepthWater = Py / 2
                 Area1 = Py * footW * footL
                 Dim area_H = area_H1 + area_H2 + area_H3 + area_H4 + area_H5 + area_H6 + area_H7 + area_H8
-                Dim Height8a As Double = gq * dx0 * dy0 * Deep2 * (Num_M + 1) * (Num_N + 1)
-                SumStatic1 = area_H * grc + weight * footW * footL * footH + Height8a * (Deep2 / 2 + tb)
-                Dim WeightSum2 As Double = grc * Area + weight * footW * footL + Height8a
+                Dim WaterWeight As Double = gq * dx0 * dy0 * Deep2 * (Num_M + 1) * (Num_N + 1)
+                SumStatic1 = area_H * grc + weight * footW * footL * footH + WaterWeight * (Deep2 / 2 + tb)
+                Dim WeightSum2 As Double = grc * Area + weight * footW * footL + WaterWeight
                 Gravity = SumStatic1 / WeightSum2
 
                 momentInert = footW * footW * footW * footL / 12
@@ -415,9 +414,9 @@ Public Class Form1
                 Py = (WeightIn + force) / (gamaR * footW * footL)
                 Area1 = Py * footW * footL
                 Dim area_HH As Double = area_H1 + area_H2 + area_H3 + area_H4 + area_H5 + area_H6 + area_H7 + area_H8
-                Dim Height8a As Double = gq * dx0 * dy0 * Deep2 * (Num_M + 1) * (Num_N + 1)
-                Dim SumStatic1 As Double = area_HH * grc + Height8a * (Deep2 / 2 + tb)
-                Dim WeigthSum1 As Double = grc * Area + Height8a
+                Dim WaterWeight As Double = gq * dx0 * dy0 * Deep2 * (Num_M + 1) * (Num_N + 1)
+                Dim SumStatic1 As Double = area_HH * grc + WaterWeight * (Deep2 / 2 + tb)
+                Dim WeigthSum1 As Double = grc * Area + WaterWeight
                 Gravity = SumStatic1 / WeigthSum1
 
                 Jx = 12 * Py * force * footW / 4
